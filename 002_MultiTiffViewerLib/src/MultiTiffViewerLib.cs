@@ -277,6 +277,31 @@ namespace MultiTiffViewerLib
     }
 
     /// <summary>
+    /// Coclass interface of the control: it shares the Guid of _DMultiTiffViewer, and CoClass lets
+    /// "new MultiTiffViewer()" create a MultiTiffViewerClass.
+    /// </summary>
+    [
+        ComImport(),
+        Guid("8EE16FCE-75CE-474A-929B-BA5711B4793D"),
+        CoClass(typeof(MultiTiffViewerClass))
+    ]
+    public interface MultiTiffViewer : _DMultiTiffViewer, _DMultiTiffViewerEvents_Event
+    {
+    }
+
+    /// <summary>
+    /// Managed face of the source interface. MultiTiffViewerClass implements no event member, so
+    /// none is declared here.
+    /// </summary>
+    [
+        ComVisible(false),
+        TypeLibType(TypeLibTypeFlags.FHidden)
+    ]
+    public interface _DMultiTiffViewerEvents_Event
+    {
+    }
+
+    /// <summary>
     /// Managed delegates matching each event signature, hidden from COM because they are only used
     /// on the .NET side to expose the control's events as ordinary .NET events.
     /// </summary>
