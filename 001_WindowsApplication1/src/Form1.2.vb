@@ -384,16 +384,16 @@ Partial Public Class Form1
         LoadPageInfo()
     End Sub
 
-    Private Sub cmdVFlip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdVFlip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVFlip.Click
         MultiTiffViewer1.Flip(True)
     End Sub
 
-    Private Sub cboAlign_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboAlign_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboAlign.SelectedIndexChanged
         ' Set the control's alignment attribute using dropdown list
         MultiTiffViewer1.XAlign = cboAlign.SelectedIndex
     End Sub
 
-    Private Sub cmdBorderColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdBorderColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBorderColor.Click
         'Open a ColorDialog to choose color of border
         If ColorDialog1.ShowDialog() = DialogResult.OK Then
             'Set the color of border in the viewer control
@@ -401,7 +401,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub chkShowBorder_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkShowBorder_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkShowBorder.CheckedChanged
         'Determine whether show the border in the viewer control
         If chkShowBorder.Checked Then
             MultiTiffViewer1.XShowBorder = True
@@ -431,82 +431,82 @@ Partial Public Class Form1
         MultiTiffViewer1.XBackStyle = cboBackStyle.SelectedIndex
     End Sub
 
-    Private Sub cmdCopyToClipboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdCopyToClipboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCopyToClipboard.Click
         MultiTiffViewer1.CopyToClipboard()
     End Sub
 
-    Private Sub cmdZoomIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdZoomIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZoomIn.Click
         ' Enlarge the image by 1.25 times
         MultiTiffViewer1.XZoomValue = 1.25
         MultiTiffViewer1.Zoom()
     End Sub
 
-    Private Sub cmdZoomOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdZoomOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZoomOut.Click
         ' Shrink the image by 0.75 times
         MultiTiffViewer1.XZoomValue = 0.75
         MultiTiffViewer1.Zoom()
     End Sub
 
-    Private Sub cmdZoomToFit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdZoomToFit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZoomToFit.Click
         ' Fit the tif image to the window
         MultiTiffViewer1.ZoomToFit()
     End Sub
 
-    Private Sub cmdZoomByWidth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdZoomByWidth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZoomByWidth.Click
         ' Fit the tif image to the window by width
         MultiTiffViewer1.ZoomToFitByWidth()
     End Sub
 
-    Private Sub cmdZoomByHeight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdZoomByHeight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZoomByHeight.Click
         ' Fit the tif image to the window by height
         MultiTiffViewer1.ZoomToFitByHeight()
     End Sub
 
-    Private Sub cmdFitToWindow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdFitToWindow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFitToWindow.Click
         ' Fit the window to the tif image
         MultiTiffViewer1.FitToWindow()
     End Sub
 
-    Private Sub cmdRotate90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdRotate90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotate90.Click
         ' Rotate the tif image right 90 degree
         MultiTiffViewer1.Rotate90()
     End Sub
 
-    Private Sub cmdRotate180_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdRotate180_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotate180.Click
         ' Rotate the tif image right 180 degree
         MultiTiffViewer1.Rotate180()
     End Sub
 
-    Private Sub cmdRotate270_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdRotate270_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotate270.Click
         ' Rotate the tif image right 270 degree
         MultiTiffViewer1.Rotate270()
     End Sub
 
-    Private Sub cmdHFlip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdHFlip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHFlip.Click
         MultiTiffViewer1.Flip(False)
     End Sub
 
-    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         ' Print the image
         MultiTiffViewer1.PrintImage()
     End Sub
 
-    Private Sub cmdPrintBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrintBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrintBySize.Click
         ' Print the image by size
         MultiTiffViewer1.PrintImageBySize(200, 200)
     End Sub
 
-    Private Sub cmdDefaultPrinter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdDefaultPrinter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDefaultPrinter.Click
         ' Print to default printer
         MultiTiffViewer1.PrintToDefaultPrinter()
     End Sub
 
-    Private Sub cmdDefaultPrinterBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdDefaultPrinterBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDefaultPrinterBySize.Click
         ' Print to default printer
         MultiTiffViewer1.PrintToDefaultPrinterBySize(200, 200)
     End Sub
 
-    Private Sub cmdSelectPrinter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSelectPrinter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectPrinter.Click
         Dim PrinterName As String
 
         ' Read the printer name that you select
@@ -521,7 +521,7 @@ Partial Public Class Form1
         MultiTiffViewer1.PrintToPrintServer(txtServerName.Text, txtPrinterName.Text)
     End Sub
 
-    Private Sub cmdSelectPrinterBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSelectPrinterBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectPrinterBySize.Click
         Dim PrinterName As String
 
         ' Read the printer name that you select
@@ -535,7 +535,7 @@ Partial Public Class Form1
         MultiTiffViewer1.PrintToPrintServerBySize(txtServerName.Text, txtPrinterName.Text, 200, 200)
     End Sub
 
-    Private Sub cmdLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLoad.Click
         ' This repeats the start-up load: it resets to page 1, reads the page count again and
         ' refreshes the fields.
         m_strFilePath = "\Multipage.tiff"
@@ -547,7 +547,7 @@ Partial Public Class Form1
         LoadPageInfo()
     End Sub
 
-    Private Sub txtBorderWidth_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtBorderWidth_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBorderWidth.Validated
         '  Set the border width of the image
         MultiTiffViewer1.XBorderWidth = txtBorderWidth.Text
     End Sub
