@@ -30,9 +30,12 @@ Namespace AxMultiTiffViewerLib
         Private m_borderColor As Color = Color.Black
         Private m_zoomValue As Double = 1.0
 
+        Shared Sub New()
+            Tiff.SetErrorHandler(New SilentErrorHandler)
+        End Sub
+
         Public Sub New()
             Me.SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
-            Tiff.SetErrorHandler(New SilentErrorHandler)
         End Sub
 
         Public Property XAlign() As Integer
@@ -94,18 +97,17 @@ Namespace AxMultiTiffViewerLib
             End Set
         End Property
 
-        ' Opened as a stream, so that MONO_IOMAP maps the backslash in the path
+        ' Files are read through a FileStream, so that MONO_IOMAP maps the backslash in the path
         Private Shared Function OpenTiff(ByVal FilePath As String, ByVal Stream As FileStream) As Tiff
             Return Tiff.ClientOpen(FilePath, "r", Stream, New TiffStream)
         End Function
 
-        Private Shared Function ReadPage(ByVal FilePath As String, ByVal Page As Integer) As Bitmap
-            Using fs As New FileStream(FilePath, FileMode.Open, FileAccess.Read)
-                Using img As Image = Image.FromStream(fs)
-                    If Page < 1 OrElse Page > img.GetFrameCount(FrameDimension.Page) Then Return Nothing
-                    img.SelectActiveFrame(FrameDimension.Page, Page - 1)
-                    Return New Bitmap(img)
-                End Using
+        ' Page Page (1-based) of the TIFF in Stream, or Nothing when it has no such page
+        Private Shared Function ReadPage(ByVal Stream As Stream, ByVal Page As Integer) As Bitmap
+            Using img As Image = Image.FromStream(Stream)
+                If Page < 1 OrElse Page > img.GetFrameCount(FrameDimension.Page) Then Return Nothing
+                img.SelectActiveFrame(FrameDimension.Page, Page - 1)
+                Return New Bitmap(img)
             End Using
         End Function
 
@@ -127,9 +129,11 @@ Namespace AxMultiTiffViewerLib
             m_tags.Clear()
             m_zoom = 1.0
             Try
-                Dim bmp As Bitmap = ReadPage(FilePath, Page)
-                If bmp Is Nothing Then Return
                 Using fs As New FileStream(FilePath, FileMode.Open, FileAccess.Read)
+                    Dim bmp As Bitmap = ReadPage(fs, Page)
+                    If bmp Is Nothing Then Return
+                    SetImage(bmp)
+                    fs.Position = 0
                     Using tif As Tiff = OpenTiff(FilePath, fs)
                         tif.SetDirectory(CShort(Page - 1))
                         For Each tag As Integer In s_tagsRead
@@ -138,7 +142,6 @@ Namespace AxMultiTiffViewerLib
                         Next
                     End Using
                 End Using
-                SetImage(bmp)
             Catch ex As Exception
                 SetImage(Nothing)
                 m_tags.Clear()
@@ -437,9 +440,11 @@ Namespace AxMultiTiffViewerLib
                     Return False
             End Select
             Try
-                Using bmp As Bitmap = ReadPage(SourcePath, Page)
-                    If bmp Is Nothing Then Return False
-                    bmp.Save(DestinationPath & "." & Type.ToLower(), format)
+                Using fs As New FileStream(SourcePath, FileMode.Open, FileAccess.Read)
+                    Using bmp As Bitmap = ReadPage(fs, Page)
+                        If bmp Is Nothing Then Return False
+                        bmp.Save(DestinationPath & "." & Type.ToLower(), format)
+                    End Using
                 End Using
                 Return True
             Catch ex As Exception
