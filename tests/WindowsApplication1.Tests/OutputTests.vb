@@ -40,7 +40,7 @@ Public Class OutputTests
 
     ' The page the printer stand-in wrote for Printer, removed before the click.
     Private Shared Function PrintedPage(ByVal Printer As String, ByVal Click As Action, Optional ByVal Answer As DialogResult = DialogResult.OK) As Size?
-        Dim page As String = Path.Combine(Path.GetTempPath(), Printer & ".png")
+        Dim page As String = AxMultiTiffViewerLib.TempFolderPrinter.PagePath(Printer)
         File.Delete(page)
         Answering(Answer, Click)
         If Not File.Exists(page) Then Return Nothing
