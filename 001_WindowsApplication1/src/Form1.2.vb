@@ -138,8 +138,10 @@ Partial Public Class Form1
             Case -1
                 txtResolutionUnit.Text = ""
             Case 1
-                txtResolutionUnit.Text = "INCH"
+                txtResolutionUnit.Text = "NONE"
             Case 2
+                txtResolutionUnit.Text = "INCH"
+            Case 3
                 txtResolutionUnit.Text = "CENTIMETER"
         End Select
 

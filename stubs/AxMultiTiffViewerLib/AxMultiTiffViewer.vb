@@ -255,11 +255,8 @@ Namespace AxMultiTiffViewerLib
             Return CShort(TagNumber(TiffTag.PREDICTOR))
         End Function
 
-        ' TIFF's 2 (inch) and 3 (centimetre) as the form reads them: 1 and 2; 0 for no unit
         Public Function GetTiffResolutionUnit() As Short
-            Dim unit As Integer = TagNumber(TiffTag.RESOLUTIONUNIT)
-            If unit = -1 Then Return -1
-            Return CShort(Math.Max(unit - 1, 0))
+            Return CShort(TagNumber(TiffTag.RESOLUTIONUNIT))
         End Function
 
         Public Function GetTiffRowsPerStrip() As Integer

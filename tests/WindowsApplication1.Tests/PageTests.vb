@@ -48,6 +48,7 @@ Public Class PageTests
             AssertPage(f, 3)
             Assert.Equal("320", f.txtWidth.Text)
             Assert.Equal("160", f.txtHeight.Text)
+            Assert.Equal("NONE", f.txtResolutionUnit.Text)
         End Using
     End Sub
 
@@ -76,6 +77,7 @@ Public Class PageTests
             AssertPage(f, 3)
             f.cmdPrev.PerformClick()
             AssertPage(f, 2)
+            Assert.Equal("CENTIMETER", f.txtResolutionUnit.Text)
             f.cmdTop.PerformClick()
             AssertPage(f, 1)
         End Using
