@@ -128,8 +128,7 @@ Partial Public Class Form1
         End Select
 
         If MultiTiffViewer1.GetTiffPredictor <> -1 Then
-            ' The predictor is converted to Integer before being shown as text.
-            txtPredictor.Text = CType(MultiTiffViewer1.GetTiffPredictor, Integer)
+            txtPredictor.Text = MultiTiffViewer1.GetTiffPredictor
         Else
             txtPredictor.Text = ""
         End If
