@@ -156,7 +156,7 @@ Partial Public Class Form1
             txtSamplesPerPixel.Text = ""
         End If
 
-        txtfSoftwareUsed.Text = MultiTiffViewer1.GetTiffSoftwareUsed
+        txtSoftwareUsed.Text = MultiTiffViewer1.GetTiffSoftwareUsed
 
         Select Case MultiTiffViewer1.GetTiffSubfileType
             Case -1

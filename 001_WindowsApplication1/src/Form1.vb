@@ -122,7 +122,7 @@ Partial Public Class Form1
     Friend WithEvents Label41 As System.Windows.Forms.Label
     Friend WithEvents txtSubfileType As System.Windows.Forms.TextBox
     Friend WithEvents Label42 As System.Windows.Forms.Label
-    Friend WithEvents txtfSoftwareUsed As System.Windows.Forms.TextBox
+    Friend WithEvents txtSoftwareUsed As System.Windows.Forms.TextBox
     Friend WithEvents Label43 As System.Windows.Forms.Label
     Friend WithEvents txtSamplesPerPixel As System.Windows.Forms.TextBox
     Friend WithEvents Label44 As System.Windows.Forms.Label
@@ -244,7 +244,7 @@ Partial Public Class Form1
         Me.Label43 = New System.Windows.Forms.Label
         Me.txtSamplesPerPixel = New System.Windows.Forms.TextBox
         Me.Label42 = New System.Windows.Forms.Label
-        Me.txtfSoftwareUsed = New System.Windows.Forms.TextBox
+        Me.txtSoftwareUsed = New System.Windows.Forms.TextBox
         Me.Label41 = New System.Windows.Forms.Label
         Me.txtSubfileType = New System.Windows.Forms.TextBox
         Me.Label25 = New System.Windows.Forms.Label
@@ -479,7 +479,7 @@ Partial Public Class Form1
         Me.GroupBox11.Controls.Add(Me.Label25)
         Me.GroupBox11.Controls.Add(Me.txtSubfileType)
         Me.GroupBox11.Controls.Add(Me.Label41)
-        Me.GroupBox11.Controls.Add(Me.txtfSoftwareUsed)
+        Me.GroupBox11.Controls.Add(Me.txtSoftwareUsed)
         Me.GroupBox11.Controls.Add(Me.Label42)
         Me.GroupBox11.Controls.Add(Me.txtSamplesPerPixel)
         Me.GroupBox11.Controls.Add(Me.Label43)
@@ -892,13 +892,13 @@ Partial Public Class Form1
         Me.Label42.TabIndex = 44
         Me.Label42.Text = "Software:"
         '
-        'txtfSoftwareUsed
+        'txtSoftwareUsed
         '
-        Me.txtfSoftwareUsed.Location = New System.Drawing.Point(592, 72)
-        Me.txtfSoftwareUsed.Name = "txtfSoftwareUsed"
-        Me.txtfSoftwareUsed.ReadOnly = True
-        Me.txtfSoftwareUsed.Size = New System.Drawing.Size(124, 20)
-        Me.txtfSoftwareUsed.TabIndex = 45
+        Me.txtSoftwareUsed.Location = New System.Drawing.Point(592, 72)
+        Me.txtSoftwareUsed.Name = "txtSoftwareUsed"
+        Me.txtSoftwareUsed.ReadOnly = True
+        Me.txtSoftwareUsed.Size = New System.Drawing.Size(124, 20)
+        Me.txtSoftwareUsed.TabIndex = 45
         '
         'Label41
         '

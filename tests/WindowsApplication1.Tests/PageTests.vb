@@ -21,7 +21,7 @@ Public Class PageTests
             Assert.Equal("Make 1", f.txtEquipMake.Text)
             Assert.Equal("Model 1", f.txtEquipModel.Text)
             Assert.Equal("Host 1", f.txtHostComputer.Text)
-            Assert.Equal("Software 1", f.txtfSoftwareUsed.Text)
+            Assert.Equal("Software 1", f.txtSoftwareUsed.Text)
             Assert.Equal("INCH", f.txtResolutionUnit.Text)
             Assert.Equal("72", f.txtXResolution.Text)
             Assert.Equal("Top/Left", f.txtOrientation.Text)
@@ -92,7 +92,7 @@ Public Class PageTests
                 {f.txtArtist, "Artist 2"}, {f.txtCopyright, "Copyright 2"}, {f.txtDateTime, "2024:02:20 14:45:10"},
                 {f.txtDescription, "Description of page 2"}, {f.txtDocumentName, "Document 2"},
                 {f.txtEquipMake, "Make 2"}, {f.txtEquipModel, "Model 2"}, {f.txtHostComputer, "Host 2"},
-                {f.txtfSoftwareUsed, "Software 2"}, {f.txtPageName, "Page 2"}, {f.txtPageNumber, "1"},
+                {f.txtSoftwareUsed, "Software 2"}, {f.txtPageName, "Page 2"}, {f.txtPageNumber, "1"},
                 {f.txtXResolution, "118"}, {f.txtYResolution, "236"}, {f.txtResolutionUnit, "CENTIMETER"},
                 {f.txtXPos, "3"}, {f.txtYPos, "4"}, {f.txtOrientation, "Bottom/Left"},
                 {f.txtBitsPerSample, "8"}, {f.txtSamplesPerPixel, "3"}, {f.txtRowsPerStrip, "300"},
